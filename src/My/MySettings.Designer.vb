@@ -68,4 +68,13 @@ Namespace My
             End Set
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.GeradorClassesVBNET.My.MySettings
+            Get
+                Return Global.GeradorClassesVBNET.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
