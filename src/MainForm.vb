@@ -180,10 +180,9 @@ Friend Class MainForm
             End With
 
             fileFullPath = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, String.Format("{0}.vb", className))
-            Dim writer As StreamWriter = File.CreateText(fileFullPath)
-            writer.Write(generatedCode.ToString)
-            writer.Close()
-            writer.Dispose()
+            Using writer As StreamWriter = File.CreateText(fileFullPath)
+                writer.Write(generatedCode.ToString)
+            End Using
 
             Cursor = Cursors.Default
             MessageBox.Show(String.Format("O arquivo da classe foi gerado e salvo em  '{0}'.", fileFullPath), _
