@@ -32,7 +32,7 @@ Partial Class MainForm
         Me.AddNewButton = New System.Windows.Forms.Button()
         Me.PropertiesDataGridView = New System.Windows.Forms.DataGridView()
         Me.NameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataTypeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.DataTypeDataGridViewComboBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.IsReadOnlyDataGridViewCheckBoxColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.IsWriteOnlyDataGridViewCheckBoxColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.IsArrayDataGridViewCheckBoxColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
@@ -157,7 +157,7 @@ Partial Class MainForm
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.PropertiesDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.PropertiesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.PropertiesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NameDataGridViewTextBoxColumn, Me.DataTypeDataGridViewTextBoxColumn, Me.IsReadOnlyDataGridViewCheckBoxColumn, Me.IsWriteOnlyDataGridViewCheckBoxColumn, Me.IsArrayDataGridViewCheckBoxColumn, Me.IsListDataGridViewCheckBoxColumn})
+        Me.PropertiesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NameDataGridViewTextBoxColumn, Me.DataTypeDataGridViewComboBoxColumn, Me.IsReadOnlyDataGridViewCheckBoxColumn, Me.IsWriteOnlyDataGridViewCheckBoxColumn, Me.IsArrayDataGridViewCheckBoxColumn, Me.IsListDataGridViewCheckBoxColumn})
         Me.PropertiesDataGridView.DataSource = Me.MemberVariableBindingSource
         Me.PropertiesDataGridView.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.PropertiesDataGridView.Location = New System.Drawing.Point(15, 19)
@@ -173,14 +173,14 @@ Partial Class MainForm
         Me.NameDataGridViewTextBoxColumn.Name = "NameDataGridViewTextBoxColumn"
         Me.NameDataGridViewTextBoxColumn.Width = 170
         '
-        'DataTypeDataGridViewTextBoxColumn
+        'DataTypeDataGridViewComboBoxColumn
         '
-        Me.DataTypeDataGridViewTextBoxColumn.DataPropertyName = "DataType"
-        Me.DataTypeDataGridViewTextBoxColumn.HeaderText = "Tipo de Dados"
-        Me.DataTypeDataGridViewTextBoxColumn.Name = "DataTypeDataGridViewTextBoxColumn"
-        Me.DataTypeDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.DataTypeDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.DataTypeDataGridViewTextBoxColumn.Width = 170
+        Me.DataTypeDataGridViewComboBoxColumn.DataPropertyName = "DataType"
+        Me.DataTypeDataGridViewComboBoxColumn.HeaderText = "Tipo de Dados"
+        Me.DataTypeDataGridViewComboBoxColumn.Name = "DataTypeDataGridViewComboBoxColumn"
+        Me.DataTypeDataGridViewComboBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataTypeDataGridViewComboBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.DataTypeDataGridViewComboBoxColumn.Width = 170
         '
         'IsReadOnlyDataGridViewCheckBoxColumn
         '
@@ -292,7 +292,7 @@ Partial Class MainForm
     Friend WithEvents GenerateClassButton As System.Windows.Forms.Button
     Friend WithEvents MemberVariableBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents NameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataTypeDataGridViewComboBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents IsReadOnlyDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents IsWriteOnlyDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents IsArrayDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn

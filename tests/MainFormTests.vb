@@ -62,7 +62,7 @@ Public Class MainFormTests
             AddHandler looker.Tick, Sub()
                                         looker.Stop()
                                         Dim form As MainForm = Application.OpenForms.OfType(Of MainForm)().Single()
-                                        Dim dataTypes As DataGridViewComboBoxColumn = form.DataTypeDataGridViewTextBoxColumn
+                                        Dim dataTypes As DataGridViewComboBoxColumn = form.DataTypeDataGridViewComboBoxColumn
                                         seen.AddRange({form.Text, form.ClassNameTextBox.Text, form._RadioButton.Checked, form.OpenFileCheckBox.Checked,
                                                        CType(dataTypes.DataSource, List(Of String)).Count, dataTypes.DefaultCellStyle.NullValue,
                                                        form.PropertiesDataGridView.Rows.Count, form.PropertiesDataGridView.Rows(0).Cells(0).Value,
