@@ -132,7 +132,7 @@ Friend Class MainForm
                 End If
                 .Append(String.Format("Public Class {0}{1}", className, Environment.NewLine))
                 If (hasData) Then
-                    .Append(String.Format("{1}#Region {0} Private Variables {0}{1}{1}", ChrW(34), Environment.NewLine))
+                    .Append(String.Format("{1}#Region {0} Private Variables {0}{1}{1}", ControlChars.Quote, Environment.NewLine))
 
                     Dim readOnlySyntaxOrWriteOnly As String = String.Empty
                     Dim privateVariable As String
